@@ -254,6 +254,10 @@ Partial Public Class FrmOutReachProgram
         End If
     End Sub
 
+    Private Sub btnInformationview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInformationview.Click
+        FrmInformation.Show()
+    End Sub
+
     'The links are used to return back to earlier menus
     Private Sub lblLinkClientOptions_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblLinkClientOptions.LinkClicked
         grpClientOptions.Visible = True

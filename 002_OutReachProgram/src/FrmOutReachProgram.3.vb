@@ -142,6 +142,7 @@ Partial Public Class FrmOutReachProgram
                 Sql = Sql & "'Male',"
             ElseIf (rbtnFemale.Checked = True) Then
                 Sql = Sql & "'Female',"
+            Else : Sql = Sql & "'',"
             End If
 
             Sql = Sql & "'" & EscapeSql(txtBirthMonth.Text) & "',"
@@ -494,6 +495,7 @@ Partial Public Class FrmOutReachProgram
                     Sql = Sql & "'Full Time',"
                 ElseIf (FrmEmploymentAssistance.rbtnPartTime.Checked = True) Then
                     Sql = Sql & "'Part Time',"
+                Else : Sql = Sql & "'',"
                 End If
 
                 If (FrmEmploymentAssistance.chkJobLeads.Checked = True) Then
@@ -530,6 +532,7 @@ Partial Public Class FrmOutReachProgram
                     Sql = Sql & "'Yes',"
                 ElseIf (FrmEmploymentAssistance.rbtnResumeNo.Checked = True) Then
                     Sql = Sql & "'No',"
+                Else : Sql = Sql & "'',"
                 End If
 
                 If (FrmEmploymentAssistance.rbtnCriminalHistoryYes.Checked = True) Then
@@ -538,6 +541,7 @@ Partial Public Class FrmOutReachProgram
                 ElseIf (FrmEmploymentAssistance.rbtnCriminalHistoryNo.Checked = True) Then
                     Sql = Sql & "'No')"
 
+                Else : Sql = Sql & "'')"
                 End If
 
                 jConnection.Execute(Sql)

@@ -444,6 +444,7 @@ Partial Public Class FrmOutReachProgram
         ' The date column must convert with CDate. The same value is shown as text in the
         ' last-visit label above.
         date2 = CDate(aRecSet.Fields("date").Value)
+        daysSince = DateDiff("d", date2, date1)
         aRecSet.Close()
         aConnection.Close()
 
@@ -498,16 +499,16 @@ Partial Public Class FrmOutReachProgram
         bRecSet.Close()
         bConnection.Close()
 
-        ' The warning depends on daysSince, which this method does not assign.
         If daysSince < 30 Then
             MessageBox.Show("This client has requested services within the last 30 days!")
         End If
     End Sub
 
     ''' <summary>
-    ''' Only file drops are accepted. Any other data shows the no-drop cursor.
+    ''' Only file drops are accepted, on DD214 and Signature alike. Any other data shows the no-drop
+    ''' cursor.
     ''' </summary>
-    Private Sub DD214_DragEnter(sender As Object, e As DragEventArgs) Handles DD214.DragEnter
+    Private Sub DD214_DragEnter(sender As Object, e As DragEventArgs) Handles DD214.DragEnter, Signature.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.All
         Else
@@ -516,16 +517,16 @@ Partial Public Class FrmOutReachProgram
     End Sub
 
     ''' <summary>
-    ''' Only the dropped paths are listed, not file contents. Dropping the same file again adds it
-    ''' again.
+    ''' Only the dropped paths are listed, in the list they were dropped on, not file contents.
+    ''' Dropping the same file again adds it again.
     ''' </summary>
-    Private Sub DD214_DragDrop(sender As Object, e As DragEventArgs) Handles DD214.DragDrop
+    Private Sub DD214_DragDrop(sender As Object, e As DragEventArgs) Handles DD214.DragDrop, Signature.DragDrop
         Dim files() As String
         Dim intCounter As Integer
         files = e.Data.GetData("FileDrop", False)
 
         For intCounter = 0 To files.Length - 1
-            DD214.Items.Add(files(intCounter))
+            sender.Items.Add(files(intCounter))
         Next
     End Sub
 

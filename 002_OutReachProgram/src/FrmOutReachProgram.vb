@@ -67,11 +67,10 @@ Partial Public Class FrmOutReachProgram
     ''' </summary>
     Dim monthCurrent As String = date1.ToString("MM")
     ''' <summary>
-    ''' daysSince is computed once, at construction, from whatever date2 holds at that moment. date2
-    ''' has no initializer, so it holds the default DateTime. Assigning date2 later does not
-    ''' recompute daysSince.
+    ''' daysSince is the number of days from date2, the stored date of the client's last visit, to
+    ''' date1. The returning-client lookup computes it once it has read date2.
     ''' </summary>
-    Dim daysSince As Integer = DateDiff("d", date2, date1)
+    Dim daysSince As Integer
 
     ''' <summary>
     ''' One manager of each kind per form instance, created during construction before

@@ -3,166 +3,15 @@ Partial Public Class OutreachDatabaseDataSet
     
     Partial Public Class Financial_AidRow
         Inherits Global.System.Data.DataRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ID() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableFinancial_Aid.IDColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'Financial_Aid' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFinancial_Aid.IDColumn) = value
-            End Set
-        End Property
 
 
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SSI() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFinancial_Aid.SSIColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SSI' in table 'Financial_Aid' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFinancial_Aid.SSIColumn) = value
-            End Set
-        End Property
 
 
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SSDI() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFinancial_Aid.SSDIColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SSDI' in table 'Financial_Aid' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFinancial_Aid.SSDIColumn) = value
-            End Set
-        End Property
 
 
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property generalPublicAssistance() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFinancial_Aid.generalPublicAssistanceColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'generalPublicAssistance' in table 'Financial_Aid' is DBNull"& _ 
-                            ".", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFinancial_Aid.generalPublicAssistanceColumn) = value
-            End Set
-        End Property
 
 
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property TANF() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFinancial_Aid.TANFColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TANF' in table 'Financial_Aid' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFinancial_Aid.TANFColumn) = value
-            End Set
-        End Property
 
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property veteranBenefits() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFinancial_Aid.veteranBenefitsColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'veteranBenefits' in table 'Financial_Aid' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFinancial_Aid.veteranBenefitsColumn) = value
-            End Set
-        End Property
-
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property foodStamps() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFinancial_Aid.foodStampsColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'foodStamps' in table 'Financial_Aid' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFinancial_Aid.foodStampsColumn) = value
-            End Set
-        End Property
-
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property employment() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFinancial_Aid.employmentColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'employment' in table 'Financial_Aid' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFinancial_Aid.employmentColumn) = value
-            End Set
-        End Property
-
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property unemployment() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFinancial_Aid.unemploymentColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'unemployment' in table 'Financial_Aid' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFinancial_Aid.unemploymentColumn) = value
-            End Set
-        End Property
-
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property medi() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFinancial_Aid.mediColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'medi' in table 'Financial_Aid' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFinancial_Aid.mediColumn) = value
-            End Set
-        End Property
 
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -547,8 +396,6 @@ Partial Public Class OutreachDatabaseDataSet
     '''</summary>
     Partial Public Class Housing_ServicesRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableHousing_Services As Housing_ServicesDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
