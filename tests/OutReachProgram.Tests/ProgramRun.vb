@@ -72,7 +72,7 @@ Friend Module ProgramRun
 
     ''' <summary>Raises a protected event method of a control, as WinForms does for user input.</summary>
     Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
     ''' <summary>Types one key into a box; True when the box takes it.</summary>
