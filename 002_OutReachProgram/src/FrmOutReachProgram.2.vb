@@ -43,7 +43,7 @@ Partial Public Class FrmOutReachProgram
         nmcTwentyFiveToSixtyFive.Value = 0
         nmcSixtyFiveToEighty.Value = 0
         nmcEightyPlus.Value = 0
-        lblTotalDependents.Text = String.Empty
+        lblTotalDependents.Text = "0"
         ' Reset along with the spinners. Otherwise a total recalculated from these fields would
         ' carry over the previous client's dependents.
         intTotalDependants = 0

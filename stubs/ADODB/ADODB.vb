@@ -83,10 +83,11 @@ Public Class Recordset
     ''' <summary>Runs Source, SQL text on ActiveConnection or a Command, and keeps the first row it returns.</summary>
     Public Sub Open(ByVal Source As Object, Optional ByVal ActiveConnection As Connection = Nothing, Optional ByVal CursorType As CursorTypeEnum = CursorTypeEnum.adOpenUnspecified, Optional ByVal LockType As LockTypeEnum = LockTypeEnum.adLockUnspecified)
         Using command As New SqliteCommand()
-            If TypeOf Source Is Command Then
-                command.Connection = Source.ActiveConnection.Sqlite
-                command.CommandText = Source.CommandText
-                For Each item As Parameter In Source.Parameters.Items
+            Dim sourceCommand As Command = TryCast(Source, Command)
+            If sourceCommand IsNot Nothing Then
+                command.Connection = sourceCommand.ActiveConnection.Sqlite
+                command.CommandText = sourceCommand.CommandText
+                For Each item As Parameter In sourceCommand.Parameters.Items
                     command.Parameters.Add(New SqliteParameter() With {.Value = item.Value})
                 Next
             Else

@@ -43,7 +43,7 @@ Public Class InputHelperTests
 
                 Raise(main.lblLinkClientOptions, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.lblLinkClientOptions.Links(0)))
                 main.btnNewClient.PerformClick()
-                Assert.Equal("", main.lblTotalDependents.Text)
+                Assert.Equal("0", main.lblTotalDependents.Text)
                 main.nmcFiveToEighteen.UpButton()
                 Assert.Equal("1", main.lblTotalDependents.Text)
             End Sub)
