@@ -41,7 +41,7 @@ Public Class InputHelperTests
                 main.nmcSixtyFiveToEighty.DownButton()
                 Assert.Equal("5", main.lblTotalDependents.Text)
 
-                Raise(main.lblLinkClientOptions, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.lblLinkClientOptions.Links(0)))
+                ClickLink(main.lblLinkClientOptions)
                 main.btnNewClient.PerformClick()
                 Assert.Equal("0", main.lblTotalDependents.Text)
                 main.nmcFiveToEighteen.UpButton()

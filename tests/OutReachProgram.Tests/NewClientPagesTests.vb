@@ -61,19 +61,19 @@ Public Class NewClientPagesTests
                 Assert.True(main.grpPersonalInfo.Visible)
                 Assert.Equal(10, main.prgOutReachProgram.Value)
 
-                Raise(main.lblServicesRequested, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.lblServicesRequested.Links(0)))
+                ClickLink(main.lblServicesRequested)
                 Assert.True(main.grpServicesRequested.Visible)
                 Assert.Equal(30, main.prgOutReachProgram.Value)
 
-                Raise(main.lblIncomeInfo, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.lblIncomeInfo.Links(0)))
+                ClickLink(main.lblIncomeInfo)
                 Assert.True(main.grpIncomeInfo.Visible)
                 Assert.Equal(20, main.prgOutReachProgram.Value)
 
-                Raise(main.lblPersonalInfo, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.lblPersonalInfo.Links(0)))
+                ClickLink(main.lblPersonalInfo)
                 Assert.True(main.grpPersonalInfo.Visible)
                 Assert.Equal(10, main.prgOutReachProgram.Value)
 
-                Raise(main.lblLinkClientOptions, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.lblLinkClientOptions.Links(0)))
+                ClickLink(main.lblLinkClientOptions)
                 Assert.True(main.grpClientOptions.Visible)
                 Assert.False(main.grpPersonalInfo.Visible)
                 Assert.Equal(0, main.prgOutReachProgram.Value)
@@ -86,8 +86,8 @@ Public Class NewClientPagesTests
         RunProgram(
             Sub(main)
                 main.btnNewClient.PerformClick()
-                Raise(main.lblIncomeInfo, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.lblIncomeInfo.Links(0)))
-                Raise(main.lblServicesRequested, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.lblServicesRequested.Links(0)))
+                ClickLink(main.lblIncomeInfo)
+                ClickLink(main.lblServicesRequested)
                 Assert.True(main.grpPersonalInfo.Visible)
                 Assert.False(main.grpIncomeInfo.Visible)
                 Assert.False(main.grpServicesRequested.Visible)

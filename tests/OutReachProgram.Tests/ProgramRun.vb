@@ -75,6 +75,11 @@ Friend Module ProgramRun
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
+    ''' <summary>Clicks a link label's link, as a user does.</summary>
+    Public Sub ClickLink(ByVal link As LinkLabel)
+        Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+    End Sub
+
     ''' <summary>Types one key into a box; True when the box takes it.</summary>
     Public Function Takes(ByVal box As Control, ByVal key As Char) As Boolean
         Dim e As New KeyPressEventArgs(key)
