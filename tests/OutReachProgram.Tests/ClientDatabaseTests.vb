@@ -137,14 +137,16 @@ Public Class ClientDatabaseTests
                 Execute("insert into financial_information (last_name, SSN_last_four, gross_monthly_income) values ('Jones', '6789', '900')")
                 LookUp(main, "Smith")
                 main.txtFirstName.Text = "Danielle"
+                main.txtLastName.Text = "Smith-Lee"
                 main.btnPersonalNext.PerformClick()
                 main.txtIncome.Text = "2000"
                 main.btnIncomeNext.PerformClick()
                 SubmitServices(main)
 
-                Assert.Equal("Danielle", Assert.Single(Rows("personal_information"))("first_name"))
+                Dim person As Dictionary(Of String, Object) = Assert.Single(Rows("personal_information"))
+                Assert.Equal({"Danielle", "Smith-Lee"}, {person("first_name"), person("last_name")})
                 Dim money As List(Of Dictionary(Of String, Object)) = Rows("financial_information")
-                Assert.Equal({"Jones:900", "Smith:2000"}, money.Select(Function(row) row("last_name") & ":" & row("gross_monthly_income")).OrderBy(Function(row) row))
+                Assert.Equal({"Jones:900", "Smith-Lee:2000"}, money.Select(Function(row) row("last_name") & ":" & row("gross_monthly_income")).OrderBy(Function(row) row))
                 Assert.Single(Rows("services_requested"))
             End Sub)
     End Sub
