@@ -88,7 +88,8 @@ Public Class ClientDatabaseTests
                 Assert.Equal("", Assert.Single(Rows("personal_information"))("sex"))
                 Dim employment As Dictionary(Of String, Object) = Assert.Single(Rows("employment_assistance"))
                 Assert.Equal({"", "No", "", ""}, {employment("work_type"), employment("job_leads"), employment("has_resume"), employment("has_criminal_history")})
-                Assert.Equal({"", "Employment Assistance"}, {Assert.Single(Rows("services_requested"))("clothing"), Assert.Single(Rows("services_requested"))("employment_assistance")})
+                Dim services As Dictionary(Of String, Object) = Assert.Single(Rows("services_requested"))
+                Assert.Equal({"", "Employment Assistance"}, {services("clothing"), services("employment_assistance")})
                 For Each table As String In {"housing_assistance", "food", "furniture", "hygiene_items", "other", "household_items", "clothing_items"}
                     Assert.Empty(Rows(table))
                 Next

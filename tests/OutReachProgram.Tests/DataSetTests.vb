@@ -16,8 +16,9 @@ Public Class DataSetTests
                 Dim contact As DataRow = data.Contact_Info.Rows.Add("C1", "1 Main St", "Troy", 12180, 5550100)
                 data.Contact_Info.Rows.Add("C2", "2 Oak Ave", "Troy", 12180, 5550101)
                 Dim person As DataRow = data.Personal_Info.Rows.Add("C1")
-                Assert.Same(contact, Assert.Single(client.GetContact_InfoRows()))
-                Assert.Equal("Troy", client.GetContact_InfoRows()(0).city)
+                Dim found As OutreachDatabaseDataSet.Contact_InfoRow = Assert.Single(client.GetContact_InfoRows())
+                Assert.Same(contact, found)
+                Assert.Equal("Troy", found.city)
                 Assert.Same(person, Assert.Single(client.GetPersonal_InfoRows()))
             End Sub)
     End Sub
