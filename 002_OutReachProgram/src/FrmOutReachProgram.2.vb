@@ -254,7 +254,113 @@ Partial Public Class FrmOutReachProgram
         End If
     End Sub
 
+    ''' <summary>
+    ''' Fills the Information screen from this form's pages and from the Public fields that the
+    ''' sub-forms' Submit set, then shows it. The clothing strings are Nothing until the clothing
+    ''' form's Submit runs, so & "" makes them empty and their labels stay hidden.
+    ''' </summary>
     Private Sub btnInformationview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInformationview.Click
+        'Personal Information
+        FrmInformation.lblInfoName.Text = Trim(txtFirstName.Text & " " & txtMiddle.Text) & " " & txtLastName.Text
+        FrmInformation.lblInfoSSN.Text = txtSSN1.Text & "-" & txtSSN2.Text & "-" & txtSSN3.Text
+        FrmInformation.lblInfoAddress.Text = txtAddress.Text & ", " & txtCity.Text & ", " & txtState.Text & " " & txtZipCode.Text
+        FrmInformation.lblInfoEmail.Text = txtEmailAddress.Text
+        FrmInformation.lblInfoTelephoneNumber.Text = "(" & txtPhoneNumberFirstDigits.Text & ") " & txtPhoneNumberSecondDigits.Text & "-" & txtPhoneNumberThirdDigits.Text
+        FrmInformation.lblInfoEducation.Text = cboEducation.Text
+        FrmInformation.lblInfoMaritalStatus.Text = cboMaritalStatus.Text
+        FrmInformation.lblInfoEthnicity.Text = cboEthnicity.Text
+        FrmInformation.lblInfoHousing.Text = cboHousingStatus.Text
+        FrmInformation.lblInfoBranchOfService.Text = cboBranchOfService.Text
+        FrmInformation.lblInfoGender.Text = If(rbtnMale.Checked, rbtnMale.Text, If(rbtnFemale.Checked, rbtnFemale.Text, ""))
+        FrmInformation.lblInfoDateOfBirth.Text = txtBirthMonth.Text & "/" & txtBirthDay.Text & "/" & txtBirthYear.Text
+        FrmInformation.lblInfoDependents.Text = "Dependents: " & lblTotalDependents.Text
+
+        'Financial Information
+        FrmInformation.lblInfoGross.Text = txtIncome.Text
+        FrmInformation.lblInfoUtilities.Text = txtUtilities.Text
+        FrmInformation.lblInfoFood.Text = txtFood.Text
+        FrmInformation.lblInfoRent.Text = txtResedentialPayment.Text
+        FrmInformation.lblInfoAutomotive.Text = txtAutomotivePayment.Text
+        FrmInformation.lblInfoInsurance.Text = txtInsurancePayment.Text
+        FrmInformation.lblInfoMisc.Text = txtMiscExpenses.Text
+        FrmInformation.chkInfoIncomeSSI.Checked = chkIncomeSSI.Checked
+        FrmInformation.chkInfoIncomeSSDI.Checked = chkIncomeSSDI.Checked
+        FrmInformation.chkInfoIncomePublicAssistance.Checked = chkIncomePublicAssistance.Checked
+        FrmInformation.chkInfoIncomeTANF.Checked = chkIncomeTANF.Checked
+        FrmInformation.chkInfoIncomeVeteransBenefits.Checked = chkIncomeVeteransBenefits.Checked
+        FrmInformation.chkInfoIncomeFoodStamps.Checked = chkIncomeFoodStamps.Checked
+        FrmInformation.chkInfoIncomeUnemployment.Checked = chkIncomeUnemployment.Checked
+        FrmInformation.chkInfoIncomeMedicare.Checked = chkIncomeMedicare.Checked
+        FrmInformation.chkInfoIncomeEmployment.Checked = chkIncomeEmployment.Checked
+        FrmInformation.chkInfoIncomeOther.Checked = chkIncomeOther.Checked
+
+        'Services Requested
+        FrmInformation.chkInfoFood.Checked = chkFood.Checked
+        FrmInformation.chkInfoFurniture.Checked = chkFurniture.Checked
+        FrmInformation.chkInfoOther.Checked = chkOther.Checked
+
+        'Clothing: a label is shown when its item was chosen, with the type and size
+        checkStringValue(strShirtType & "", FrmInformation.lblInfoShirt)
+        FrmInformation.lblInfoShirt.Text = "Shirt: " & strShirtType & " " & strShirtSize
+        checkStringValue(strShoesType & "", FrmInformation.lblInfoShoes)
+        FrmInformation.lblInfoShoes.Text = "Shoes: " & strShoesType & " " & strShoesSize
+        checkStringValue(strHatSummerType & "", FrmInformation.lblInfoHatSummer)
+        FrmInformation.lblInfoHatSummer.Text = "Hat: " & strHatSummerType & " " & strHatSummerSize
+        checkStringValue(strShortsType & "", FrmInformation.lblInfoShorts)
+        FrmInformation.lblInfoShorts.Text = "Shorts: " & strShortsType & " " & strShortsSize
+        checkStringValue(strSocksType & "", FrmInformation.lblInfoSocks)
+        FrmInformation.lblInfoSocks.Text = "Socks: " & strSocksType & " " & strSocksSize
+        checkStringValue(strBeltType & "", FrmInformation.lblInfoBelt)
+        FrmInformation.lblInfoBelt.Text = "Belt: " & strBeltType & " " & strBeltSize
+        checkStringValue(strHatWinterType & "", FrmInformation.lblInfoHatWinter)
+        FrmInformation.lblInfoHatWinter.Text = "Hat: " & strHatWinterType & " " & strHatWinterSize
+        checkStringValue(strGlovesType & "", FrmInformation.lblInfoGloves)
+        FrmInformation.lblInfoGloves.Text = "Gloves: " & strGlovesType & " " & strGlovesSize
+        checkStringValue(strScarfType & "", FrmInformation.lblInfoScarf)
+        FrmInformation.lblInfoScarf.Text = "Scarf: " & strScarfType & " " & strScarfSize
+        checkStringValue(strCoatType & "", FrmInformation.lblInfoCoat)
+        FrmInformation.lblInfoCoat.Text = "Coat: " & strCoatType & " " & strCoatSize
+        checkStringValue(strMPantsType & "", FrmInformation.lblInfoMPants)
+        FrmInformation.lblInfoMPants.Text = "M Pants: " & strMPantsType & " " & strMPantsSize
+        checkStringValue(strFPantsType & "", FrmInformation.lblInfoFPants)
+        FrmInformation.lblInfoFPants.Text = "F Pants: " & strFPantsType & " " & strFPantsSize
+        FrmInformation.lblInfoLongJohns.Visible = boolLongJohns
+        FrmInformation.lblInfoLongJohns.Text = "Long Johns: " & strLongJohnsSize
+        FrmInformation.lblInfoDresses.Visible = boolDresses
+        FrmInformation.lblInfoDresses.Text = "Dress: " & strDressesSize
+
+        'Household Items
+        FrmInformation.chkInfoToaster.Checked = boolToaster
+        FrmInformation.chkInfoDishes.Checked = boolDishes
+        FrmInformation.chkInfoCanOpener.Checked = boolCanOpener
+        FrmInformation.chkInfoSilverware.Checked = boolSilverware
+        FrmInformation.lblInfoPotsAndPans.Text = "Pots and Pans: " & intPotsAndPans
+        FrmInformation.lblInfoBedSheets.Text = "Bed Sheets: " & strBedSheets
+
+        'Hygiene Items
+        FrmInformation.chkInfoMale.Checked = boolMale
+        FrmInformation.chkInfoFemale.Checked = boolFemale
+        FrmInformation.lblInfoHygieneBoys.Text = "Boys: " & intBoys
+        FrmInformation.lblInfoHygieneGirls.Text = "Girls: " & intGirls
+
+        'Employment Assistance
+        FrmInformation.lblInfoFullPartTime.Text = If(boolFullTime, "Full Time", "Part Time")
+        FrmInformation.lblInfoResume.Text = If(boolOwnResume, "Resume", "No Resume")
+        FrmInformation.lblInfoCriminalHistory.Text = If(boolCriminalHistory, "Criminal Record", "No Criminal Record")
+        FrmInformation.chkInfoJobLeads.Checked = boolJobLeads
+        FrmInformation.chkInfoComputerTraining.Checked = boolComputerTraining
+        FrmInformation.chkInfoResume.Checked = boolResume
+        FrmInformation.chkInfoOccupationalSkillsAssessment.Checked = boolOccupationalSkillsAssessment
+        FrmInformation.chkInfoInterviewTraining.Checked = boolInterviewTraining
+        FrmInformation.chkInfoCounceling.Checked = boolCounseling
+
+        'Housing Assistance
+        FrmInformation.chkInfoTransitional.Checked = boolTransitional
+        FrmInformation.chkInfoPermanentHousingAssistance.Checked = boolPermanentHousingAssistance
+        FrmInformation.chkInfoActiveDuty.Checked = boolActiveDuty
+        FrmInformation.chkInfoDischargeStatus.Checked = boolDischargeStatus
+        FrmInformation.chkInfoPermanentHousing.Checked = boolPermanentHousing
+
         FrmInformation.Show()
     End Sub
 
