@@ -7,8 +7,7 @@ Imports OutReachProgram.OutreachDatabaseDataSet
 Public Class FrmInformation
     ''' <summary>
     ''' Opened when the form instance is created, overwriting any earlier clientinfo.txt in the
-    ''' working directory. Both Close and Save close it. After one Save, a later write throws, and
-    ''' the Catch below reports it.
+    ''' working directory. Save closes it and a later Save opens it again; closing the form closes it.
     ''' </summary>
     Public informationTextFile As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter("clientinfo.txt", False)
     ''' <summary>
@@ -54,9 +53,17 @@ Public Class FrmInformation
 
     End Sub
 
+    ''' <summary>
+    ''' However the form closes, with Close or the window's close box, the file is released.
+    ''' </summary>
+    Private Sub FrmInformation_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        informationTextFile.Close()
+    End Sub
+
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' Fill Info File
         Try
+            If informationTextFile.BaseStream Is Nothing Then informationTextFile = My.Computer.FileSystem.OpenTextFileWriter("clientinfo.txt", False)
             'Personal Information
 
             '--------------------------------------------------------------------------------------
@@ -157,7 +164,8 @@ Public Class FrmInformation
 
             ' End Of File
         Catch ex As Exception
-            ' Lines written before the failure stay in the writer, and the file stays open.
+            ' Lines written before the failure stay in the writer, and the file stays open until the
+            ' form closes.
             MessageBox.Show(ex.Message, "Error")
         End Try
 

@@ -4,95 +4,94 @@ Partial Public Class FrmOutReachProgram
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each event counts as one step up or down. intZeroToFour mirrors the value last seen, so the
-    ''' total stays in step only while each change moves the control by exactly one. An unchanged or
-    ''' lower value takes the decrement path.
+    ''' Each event moves the total by the change from the value last seen, which intZeroToFour
+    ''' mirrors, so a jump of several (a typed number or a lookup) keeps the total in step.
     ''' </summary>
     Private Sub nmcZeroToFour_ValueChanged(sender As Object, e As EventArgs) Handles nmcZeroToFour.ValueChanged
         If nmcZeroToFour.Value > intZeroToFour Then
-            intTotalDependants += 1
+            intTotalDependants += nmcZeroToFour.Value - intZeroToFour
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intZeroToFour += 1
+            intZeroToFour = nmcZeroToFour.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intZeroToFour - nmcZeroToFour.Value
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intZeroToFour -= 1
+            intZeroToFour = nmcZeroToFour.Value
         End If
     End Sub
 
     ''' <summary>
-    ''' Same one-step bookkeeping as the zero-to-four counter, with intFiveToEighteen as the mirror.
+    ''' Same bookkeeping as the zero-to-four counter, with intFiveToEighteen as the mirror.
     ''' </summary>
     Private Sub nmcFiveToEighteen_ValueChanged(sender As Object, e As EventArgs) Handles nmcFiveToEighteen.ValueChanged
         If nmcFiveToEighteen.Value > intFiveToEighteen Then
-            intTotalDependants += 1
+            intTotalDependants += nmcFiveToEighteen.Value - intFiveToEighteen
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intFiveToEighteen += 1
+            intFiveToEighteen = nmcFiveToEighteen.Value
 
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intFiveToEighteen - nmcFiveToEighteen.Value
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intFiveToEighteen -= 1
+            intFiveToEighteen = nmcFiveToEighteen.Value
         End If
     End Sub
 
     ''' <summary>
-    ''' Same one-step bookkeeping, with intEighteenToTwentyFive as the mirror.
+    ''' Same bookkeeping, with intEighteenToTwentyFive as the mirror.
     ''' </summary>
     Private Sub nmcEighteenToTwentyFive_ValueChanged(sender As Object, e As EventArgs) Handles nmcEighteenToTwentyFive.ValueChanged
         If nmcEighteenToTwentyFive.Value > intEighteenToTwentyFive Then
-            intTotalDependants += 1
+            intTotalDependants += nmcEighteenToTwentyFive.Value - intEighteenToTwentyFive
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intEighteenToTwentyFive += 1
+            intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intEighteenToTwentyFive - nmcEighteenToTwentyFive.Value
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intEighteenToTwentyFive -= 1
+            intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
         End If
     End Sub
 
     ''' <summary>
-    ''' Same one-step bookkeeping, with intTwentyFiveToSixtyFive as the mirror.
+    ''' Same bookkeeping, with intTwentyFiveToSixtyFive as the mirror.
     ''' </summary>
     Private Sub nmcTwentyFiveToSixtyFive_ValueChanged(sender As Object, e As EventArgs) Handles nmcTwentyFiveToSixtyFive.ValueChanged
         If nmcTwentyFiveToSixtyFive.Value > intTwentyFiveToSixtyFive Then
-            intTotalDependants += 1
+            intTotalDependants += nmcTwentyFiveToSixtyFive.Value - intTwentyFiveToSixtyFive
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intTwentyFiveToSixtyFive += 1
+            intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intTwentyFiveToSixtyFive - nmcTwentyFiveToSixtyFive.Value
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intTwentyFiveToSixtyFive -= 1
+            intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
         End If
     End Sub
 
     ''' <summary>
-    ''' Same one-step bookkeeping, with intSixtyFiveToEighty as the mirror.
+    ''' Same bookkeeping, with intSixtyFiveToEighty as the mirror.
     ''' </summary>
     Private Sub nmcSixtyFiveToEighty_ValueChanged(sender As Object, e As EventArgs) Handles nmcSixtyFiveToEighty.ValueChanged
         If nmcSixtyFiveToEighty.Value > intSixtyFiveToEighty Then
-            intTotalDependants += 1
+            intTotalDependants += nmcSixtyFiveToEighty.Value - intSixtyFiveToEighty
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intSixtyFiveToEighty += 1
+            intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intSixtyFiveToEighty - nmcSixtyFiveToEighty.Value
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intSixtyFiveToEighty -= 1
+            intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
         End If
     End Sub
 
     ''' <summary>
-    ''' Same one-step bookkeeping, with intEightyPlus as the mirror.
+    ''' Same bookkeeping, with intEightyPlus as the mirror.
     ''' </summary>
     Private Sub nmcEightyPlus_ValueChanged(sender As Object, e As EventArgs) Handles nmcEightyPlus.ValueChanged
         If nmcEightyPlus.Value > intEightyPlus Then
-            intTotalDependants += 1
+            intTotalDependants += nmcEightyPlus.Value - intEightyPlus
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intEightyPlus += 1
+            intEightyPlus = nmcEightyPlus.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intEightyPlus - nmcEightyPlus.Value
             lblTotalDependents.Text = intTotalDependants.ToString()
-            intEightyPlus -= 1
+            intEightyPlus = nmcEightyPlus.Value
         End If
     End Sub
 
@@ -357,147 +356,156 @@ Partial Public Class FrmOutReachProgram
             intProgressCheck += 1
         End If
 
-        ' The two connections are used in turn: aConnection for the personal query and bConnection
-        ' for the financial query. Each is closed after its recordset.
-        aConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
-        bConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
-        Dim cmdPersonal As New ADODB.Command
-        cmdPersonal.ActiveConnection = aConnection
-        ' The values are bound to the positional ? markers in the order they are appended: last
-        ' name, then the last four SSN digits.
-        cmdPersonal.CommandText = "select * from personal_information where last_name=? and SSN_last_four=?"
-        cmdPersonal.Parameters.Append(cmdPersonal.CreateParameter("last_name", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastNameSearch.Text))
-        cmdPersonal.Parameters.Append(cmdPersonal.CreateParameter("SSN_last_four", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastFourSSNSearch.Text))
-        aRecSet.Open(cmdPersonal, , CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockUnspecified)
+        Try
+            ' The two connections are used in turn: aConnection for the personal query and bConnection
+            ' for the financial query. Each is closed after its recordset.
+            aConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+            bConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+            Dim cmdPersonal As New ADODB.Command
+            cmdPersonal.ActiveConnection = aConnection
+            ' The values are bound to the positional ? markers in the order they are appended: last
+            ' name, then the last four SSN digits.
+            cmdPersonal.CommandText = "select * from personal_information where last_name=? and SSN_last_four=?"
+            cmdPersonal.Parameters.Append(cmdPersonal.CreateParameter("last_name", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastNameSearch.Text))
+            cmdPersonal.Parameters.Append(cmdPersonal.CreateParameter("SSN_last_four", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastFourSSNSearch.Text))
+            aRecSet.Open(cmdPersonal, , CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockUnspecified)
 
-        ' With no match, the whole application restarts and everything entered on any open form is
-        ' lost. Exit Sub keeps the fill below from running.
-        If aRecSet.EOF Then
-            MsgBox("There is no record that matches that input")
-            Application.Restart()
-            Exit Sub
-        End If
+            ' With no match, the whole application restarts and everything entered on any open form is
+            ' lost. Exit Sub keeps the fill below from running.
+            If aRecSet.EOF Then
+                MsgBox("There is no record that matches that input")
+                Application.Restart()
+                Exit Sub
+            End If
 
-        ' Only the first matching row is read when several clients share a last name and last four
-        ' digits. Each column is assigned as is, so a Null in any of them raises an error at that
-        ' line.
-        txtFirstName.Text = aRecSet.Fields("first_name").Value
-        txtLastName.Text = aRecSet.Fields("last_name").Value
-        txtMiddle.Text = aRecSet.Fields("MI").Value
-        txtSSN1.Text = aRecSet.Fields("SSN_first_three").Value
-        txtSSN2.Text = aRecSet.Fields("SSN_second_two").Value
-        txtSSN3.Text = aRecSet.Fields("SSN_last_four").Value
-        txtAddress.Text = aRecSet.Fields("address").Value
-        txtCity.Text = aRecSet.Fields("city").Value
-        txtState.Text = aRecSet.Fields("state").Value
-        txtZipCode.Text = aRecSet.Fields("zip").Value
-        txtEmailAddress.Text = aRecSet.Fields("email").Value
-        txtPhoneNumberFirstDigits.Text = aRecSet.Fields("phone_first_three").Value
-        txtPhoneNumberSecondDigits.Text = aRecSet.Fields("phone_second_three").Value
-        txtPhoneNumberThirdDigits.Text = aRecSet.Fields("phone_last_four").Value
-        cboEducation.Text = aRecSet.Fields("education").Value
-        cboMaritalStatus.Text = aRecSet.Fields("marital_status").Value
-        cboEthnicity.Text = aRecSet.Fields("ethnicity").Value
-        cboHousingStatus.Text = aRecSet.Fields("housing_status").Value
-        cboBranchOfService.Text = aRecSet.Fields("branch_of_service").Value
+            ' Only the first matching row is read when several clients share a last name and last four
+            ' digits. Each column is assigned as is, so a Null in any of them raises an error at that
+            ' line.
+            txtFirstName.Text = aRecSet.Fields("first_name").Value
+            txtLastName.Text = aRecSet.Fields("last_name").Value
+            txtMiddle.Text = aRecSet.Fields("MI").Value
+            txtSSN1.Text = aRecSet.Fields("SSN_first_three").Value
+            txtSSN2.Text = aRecSet.Fields("SSN_second_two").Value
+            txtSSN3.Text = aRecSet.Fields("SSN_last_four").Value
+            txtAddress.Text = aRecSet.Fields("address").Value
+            txtCity.Text = aRecSet.Fields("city").Value
+            txtState.Text = aRecSet.Fields("state").Value
+            txtZipCode.Text = aRecSet.Fields("zip").Value
+            txtEmailAddress.Text = aRecSet.Fields("email").Value
+            txtPhoneNumberFirstDigits.Text = aRecSet.Fields("phone_first_three").Value
+            txtPhoneNumberSecondDigits.Text = aRecSet.Fields("phone_second_three").Value
+            txtPhoneNumberThirdDigits.Text = aRecSet.Fields("phone_last_four").Value
+            cboEducation.Text = aRecSet.Fields("education").Value
+            cboMaritalStatus.Text = aRecSet.Fields("marital_status").Value
+            cboEthnicity.Text = aRecSet.Fields("ethnicity").Value
+            cboHousingStatus.Text = aRecSet.Fields("housing_status").Value
+            cboBranchOfService.Text = aRecSet.Fields("branch_of_service").Value
 
-        ' Only the exact strings "Male" and "Female" set a button. Any other value leaves the
-        ' previous selection.
-        If aRecSet.Fields("sex").Value = "Male" Then
-            rbtnMale.Checked = True
-        End If
+            ' Only the exact strings "Male" and "Female" set a button. Any other value leaves the
+            ' previous selection.
+            If aRecSet.Fields("sex").Value = "Male" Then
+                rbtnMale.Checked = True
+            End If
 
-        If aRecSet.Fields("sex").Value = "Female" Then
-            rbtnFemale.Checked = True
-        End If
+            If aRecSet.Fields("sex").Value = "Female" Then
+                rbtnFemale.Checked = True
+            End If
 
-        txtBirthMonth.Text = aRecSet.Fields("birth_month").Value
-        txtBirthDay.Text = aRecSet.Fields("birth_day").Value
-        txtBirthYear.Text = aRecSet.Fields("birth_year").Value
+            txtBirthMonth.Text = aRecSet.Fields("birth_month").Value
+            txtBirthDay.Text = aRecSet.Fields("birth_day").Value
+            txtBirthYear.Text = aRecSet.Fields("birth_year").Value
 
 
-        ' Flags are stored as their label text, and a box is checked only on an exact match. A
-        ' non-matching value leaves the box as it was.
-        If aRecSet.Fields("REST").Value = "REST" Then
-            chkREST.Checked = True
-        End If
+            ' Flags are stored as their label text, and a box is checked only on an exact match. A
+            ' non-matching value leaves the box as it was.
+            If aRecSet.Fields("REST").Value = "REST" Then
+                chkREST.Checked = True
+            End If
 
-        If aRecSet.Fields("supportive_housing").Value = "Supportive Housing" Then
-            chkSupportiveHousing.Checked = True
-        End If
+            If aRecSet.Fields("supportive_housing").Value = "Supportive Housing" Then
+                chkSupportiveHousing.Checked = True
+            End If
 
-        ' Setting each spinner fires its ValueChanged handler, which moves intTotalDependants one
-        ' step per change. The label is then overwritten with the stored total, while
-        ' intTotalDependants keeps what the handlers left.
-        nmcZeroToFour.Value = aRecSet.Fields("0-4_dep").Value
-        nmcFiveToEighteen.Value = aRecSet.Fields("5-18_dep").Value
-        nmcEighteenToTwentyFive.Value = aRecSet.Fields("18-25_dep").Value
-        nmcTwentyFiveToSixtyFive.Value = aRecSet.Fields("25-65_dep").Value
-        nmcSixtyFiveToEighty.Value = aRecSet.Fields("65-80_dep").Value
-        nmcEightyPlus.Value = aRecSet.Fields("80+_dep").Value
-        lblTotalDependents.Text = aRecSet.Fields("total_dependents").Value
-        lblLastSubmission.Text = "Date of Last Visit: " & aRecSet.Fields("date").Value
+            ' Setting each spinner fires its ValueChanged handler, which moves intTotalDependants by
+            ' the change. The label is then overwritten with the stored total, while
+            ' intTotalDependants keeps what the handlers left.
+            nmcZeroToFour.Value = aRecSet.Fields("0-4_dep").Value
+            nmcFiveToEighteen.Value = aRecSet.Fields("5-18_dep").Value
+            nmcEighteenToTwentyFive.Value = aRecSet.Fields("18-25_dep").Value
+            nmcTwentyFiveToSixtyFive.Value = aRecSet.Fields("25-65_dep").Value
+            nmcSixtyFiveToEighty.Value = aRecSet.Fields("65-80_dep").Value
+            nmcEightyPlus.Value = aRecSet.Fields("80+_dep").Value
+            lblTotalDependents.Text = aRecSet.Fields("total_dependents").Value
+            lblLastSubmission.Text = "Date of Last Visit: " & aRecSet.Fields("date").Value
 
-        grpClientOptions.Visible = False
-        grpPersonalInfo.Visible = True
-        lookupFlag = 1
-        ' The date column must convert with CDate. The same value is shown as text in the
-        ' last-visit label above.
-        date2 = CDate(aRecSet.Fields("date").Value)
-        daysSince = DateDiff("d", date2, date1)
-        aRecSet.Close()
-        aConnection.Close()
+            grpClientOptions.Visible = False
+            grpPersonalInfo.Visible = True
+            lookupFlag = 1
+            ' The date column must convert with CDate. The same value is shown as text in the
+            ' last-visit label above.
+            date2 = CDate(aRecSet.Fields("date").Value)
+            daysSince = DateDiff("d", date2, date1)
+            aRecSet.Close()
+            aConnection.Close()
 
-        Dim cmdFinancial As New ADODB.Command
-        cmdFinancial.ActiveConnection = bConnection
-        cmdFinancial.CommandText = "select * from financial_information where last_name=? and SSN_last_four=?"
-        cmdFinancial.Parameters.Append(cmdFinancial.CreateParameter("last_name", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastNameSearch.Text))
-        cmdFinancial.Parameters.Append(cmdFinancial.CreateParameter("SSN_last_four", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastFourSSNSearch.Text))
-        ' This assumes a financial row exists for the same name and digits. There is no EOF check
-        ' before the fields are read.
-        bRecSet.Open(cmdFinancial, , CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockUnspecified)
-        txtIncome.Text = bRecSet.Fields("gross_monthly_income").Value
-        txtUtilities.Text = bRecSet.Fields("utilities").Value
-        txtFood.Text = bRecSet.Fields("food").Value
-        txtResedentialPayment.Text = bRecSet.Fields("rent_mortgage").Value
-        txtAutomotivePayment.Text = bRecSet.Fields("automotive_payment").Value
-        txtInsurancePayment.Text = bRecSet.Fields("insurance_payment").Value
-        txtMiscExpenses.Text = bRecSet.Fields("misc_expenses").Value
+            Dim cmdFinancial As New ADODB.Command
+            cmdFinancial.ActiveConnection = bConnection
+            cmdFinancial.CommandText = "select * from financial_information where last_name=? and SSN_last_four=?"
+            cmdFinancial.Parameters.Append(cmdFinancial.CreateParameter("last_name", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastNameSearch.Text))
+            cmdFinancial.Parameters.Append(cmdFinancial.CreateParameter("SSN_last_four", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastFourSSNSearch.Text))
+            ' A client with no financial row for the same name and digits keeps the income page
+            ' empty.
+            bRecSet.Open(cmdFinancial, , CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockUnspecified)
+            If Not bRecSet.EOF Then
+                txtIncome.Text = bRecSet.Fields("gross_monthly_income").Value
+                txtUtilities.Text = bRecSet.Fields("utilities").Value
+                txtFood.Text = bRecSet.Fields("food").Value
+                txtResedentialPayment.Text = bRecSet.Fields("rent_mortgage").Value
+                txtAutomotivePayment.Text = bRecSet.Fields("automotive_payment").Value
+                txtInsurancePayment.Text = bRecSet.Fields("insurance_payment").Value
+                txtMiscExpenses.Text = bRecSet.Fields("misc_expenses").Value
 
-        If bRecSet.Fields("SSI").Value = "SSI" Then
-            chkIncomeSSI.Checked = True
-        End If
+                If bRecSet.Fields("SSI").Value = "SSI" Then
+                    chkIncomeSSI.Checked = True
+                End If
 
-        If bRecSet.Fields("SSDI").Value = "SSDI" Then
-            chkIncomeSSDI.Checked = True
-        End If
-        If bRecSet.Fields("public_assistance").Value = "Public Assistance" Then
-            chkIncomePublicAssistance.Checked = True
-        End If
-        If bRecSet.Fields("other").Value = "Other" Then
-            chkIncomeOther.Checked = True
-        End If
-        If bRecSet.Fields("food_stamps").Value = "Food Stamps" Then
-            chkIncomeFoodStamps.Checked = True
-        End If
-        If bRecSet.Fields("veterans_benefits").Value = "Veterans Benefits" Then
-            chkIncomeVeteransBenefits.Checked = True
-        End If
-        If bRecSet.Fields("unemployment").Value = "Unemployment" Then
-            chkIncomeUnemployment.Checked = True
-        End If
-        If bRecSet.Fields("medicare_medicaid").Value = "Medicare/Medicaid" Then
-            chkIncomeMedicare.Checked = True
-        End If
-        If bRecSet.Fields("employment").Value = "Employment" Then
-            chkIncomeEmployment.Checked = True
-        End If
-        If bRecSet.Fields("TANF").Value = "TANF" Then
-            chkIncomeTANF.Checked = True
-        End If
+                If bRecSet.Fields("SSDI").Value = "SSDI" Then
+                    chkIncomeSSDI.Checked = True
+                End If
+                If bRecSet.Fields("public_assistance").Value = "Public Assistance" Then
+                    chkIncomePublicAssistance.Checked = True
+                End If
+                If bRecSet.Fields("other").Value = "Other" Then
+                    chkIncomeOther.Checked = True
+                End If
+                If bRecSet.Fields("food_stamps").Value = "Food Stamps" Then
+                    chkIncomeFoodStamps.Checked = True
+                End If
+                If bRecSet.Fields("veterans_benefits").Value = "Veterans Benefits" Then
+                    chkIncomeVeteransBenefits.Checked = True
+                End If
+                If bRecSet.Fields("unemployment").Value = "Unemployment" Then
+                    chkIncomeUnemployment.Checked = True
+                End If
+                If bRecSet.Fields("medicare_medicaid").Value = "Medicare/Medicaid" Then
+                    chkIncomeMedicare.Checked = True
+                End If
+                If bRecSet.Fields("employment").Value = "Employment" Then
+                    chkIncomeEmployment.Checked = True
+                End If
+                If bRecSet.Fields("TANF").Value = "TANF" Then
+                    chkIncomeTANF.Checked = True
+                End If
+            End If
 
-        bRecSet.Close()
-        bConnection.Close()
+            bRecSet.Close()
+            bConnection.Close()
+        Finally
+            ' An error while filling, such as a Null column, must not leave a connection open for
+            ' the next lookup to open again.
+            If aConnection.State = ObjectStateEnum.adStateOpen Then aConnection.Close()
+            If bConnection.State = ObjectStateEnum.adStateOpen Then bConnection.Close()
+        End Try
 
         If daysSince < 30 Then
             MessageBox.Show("This client has requested services within the last 30 days!")

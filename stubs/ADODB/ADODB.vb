@@ -22,10 +22,17 @@ Public Enum LockTypeEnum
     adLockUnspecified = -1
 End Enum
 
+Public Enum ObjectStateEnum
+    adStateClosed = 0
+    adStateOpen = 1
+End Enum
+
 Public Class Connection
     Friend Sqlite As SqliteConnection
 
+    ''' <summary>Like ADODB, refuses to open a connection that is open already.</summary>
     Public Sub Open(ByVal ConnectionString As String)
+        If Sqlite IsNot Nothing Then Throw New InvalidOperationException("The connection is already open.")
         Dim settings As New Common.DbConnectionStringBuilder()
         settings.ConnectionString = ConnectionString
         Dim folder As String = Environment.GetEnvironmentVariable("ADODB_DATA_DIR")
@@ -45,6 +52,12 @@ Public Class Connection
         Sqlite.Close()
         Sqlite = Nothing
     End Sub
+
+    Public ReadOnly Property State() As ObjectStateEnum
+        Get
+            Return If(Sqlite Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+        End Get
+    End Property
 End Class
 
 Public Class Parameter

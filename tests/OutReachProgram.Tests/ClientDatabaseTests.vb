@@ -110,6 +110,8 @@ Public Class ClientDatabaseTests
                     Assert.False(main.chkSupportiveHousing.Checked)
                     Assert.Equal(2, main.nmcEightyPlus.Value)
                     Assert.Equal("3", main.lblTotalDependents.Text)
+                    main.nmcEightyPlus.DownButton()
+                    Assert.Equal("2", main.lblTotalDependents.Text)
                     Assert.Equal({"1500", "120", "300", "700", "0", "80", "40"}, {main.txtIncome.Text, main.txtUtilities.Text, main.txtFood.Text, main.txtResedentialPayment.Text, main.txtAutomotivePayment.Text, main.txtInsurancePayment.Text, main.txtMiscExpenses.Text})
                     Assert.Equal({True, True, True, False}, {main.chkIncomeSSI.Checked, main.chkIncomeFoodStamps.Checked, main.chkIncomeTANF.Checked, main.chkIncomeSSDI.Checked})
                     Assert.StartsWith("Date of Last Visit: ", main.lblLastSubmission.Text)
@@ -127,6 +129,26 @@ Public Class ClientDatabaseTests
                 Assert.Equal({"There is no record that matches that input"}, Messages)
                 Assert.Equal("", main.txtFirstName.Text)
                 Assert.True(main.grpClientOptions.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReturningClientWithoutAFinancialRowOrWithANullColumnLeavesTheNextLookupWorking()
+        RunProgram(
+            Sub(main)
+                StoreClient(45)
+                Execute("delete from financial_information")
+                LookUp(main, "Smith")
+                Assert.Equal("Dana", main.txtFirstName.Text)
+                Assert.Equal("", main.txtIncome.Text)
+
+                Execute("update personal_information set city = null")
+                ClickLink(main.lblLinkClientOptions)
+                Assert.Throws(Of InvalidCastException)(Sub() LookUp(main, "Smith"))
+                Execute("update personal_information set city = 'Troy'")
+                ClickLink(main.lblLinkClientOptions)
+                LookUp(main, "Smith")
+                Assert.Equal("Troy", main.txtCity.Text)
             End Sub)
     End Sub
 

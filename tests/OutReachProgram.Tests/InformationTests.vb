@@ -43,6 +43,24 @@ Public Class InformationTests
     End Sub
 
     <Fact>
+    Public Sub TheScreenOpensAgainAfterItsCloseBoxAndASecondSaveWritesTheNewSummary()
+        RunProgram(
+            Sub(main)
+                EnterPersonalAndIncome(main, "Smith", "6789")
+                main.chkOther.Checked = True
+                main.txtOther.Text = "bus pass"
+                main.btnInformationview.PerformClick()
+                Forms.FrmInformation.Close()
+                main.btnInformationview.PerformClick()
+                Forms.FrmInformation.btnSave.PerformClick()
+                main.txtOther.Text = "bus fare"
+                Forms.FrmInformation.btnSave.PerformClick()
+                Assert.Empty(Messages)
+                Assert.Matches("^Miscellaneous:\s+bus fare$", File.ReadAllLines(Path.Combine(Folder, "clientinfo.txt")).Last().Trim())
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub InformationOpensRightAfterNewClientWithNothingChosen()
         RunProgram(
             Sub(main)
