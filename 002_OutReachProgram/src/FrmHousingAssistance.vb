@@ -4,10 +4,6 @@ Public Class FrmHousingAssistance
         grpSSVFAssistance.Visible = True
     End Sub
 
-    Private Sub btnHousingSubmit_Click(sender As Object, e As EventArgs)
-
-    End Sub
-
     Private Sub btnHousingBack_Click(sender As Object, e As EventArgs) Handles btnHousingBack.Click
         ' Both panels share one location and size, so z-order plus Visible decide which one shows.
         If grpCaseManager.Visible = True Then
@@ -28,7 +24,7 @@ Public Class FrmHousingAssistance
     ''' question cannot return to neither. The partner's handler fires back only once, since
     ''' CheckedChanged is raised only on a real change.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles chkActiveDutyYes.CheckedChanged
+    Private Sub chkActiveDutyYes_CheckedChanged(sender As Object, e As EventArgs) Handles chkActiveDutyYes.CheckedChanged
         If chkActiveDutyYes.Checked Then
             chkActiveDutyNo.Checked = False
         Else
@@ -77,7 +73,7 @@ Public Class FrmHousingAssistance
         End If
     End Sub
 
-    Private Sub btnHousingSubmit_Click_1(sender As Object, e As EventArgs) Handles btnHousingSubmit.Click
+    Private Sub btnHousingSubmit_Click(sender As Object, e As EventArgs) Handles btnHousingSubmit.Click
         ' Any one Yes, not all three, is enough to swap to the case manager panel on the first
         ' click; a second click, or no Yes at all, hides the dialog.
         If (chkActiveDutyYes.Checked Or chkDischargeStatusYes.Checked Or chkPermanentHousingYes.Checked) And grpCaseManager.Visible = False Then

@@ -44,7 +44,7 @@ Public Class FrmInformation
     ''' <summary>
     ''' Closing the writer flushes buffered text to disk before the form goes away.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         'Close Info file
         informationTextFile.Close()
 

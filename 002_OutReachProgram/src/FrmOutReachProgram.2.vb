@@ -378,7 +378,7 @@ Partial Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub btnBack_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPersonalBack.Click
+    Private Sub btnPersonalBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPersonalBack.Click
         grpClientOptions.Visible = True
         grpPersonalInfo.Visible = False
         ' Restart shuts the application down and starts a new instance. Everything entered here
@@ -403,7 +403,7 @@ Partial Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncomeBack.Click
+    Private Sub btnIncomeBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncomeBack.Click
         grpIncomeInfo.Visible = False
         grpPersonalInfo.Visible = True
 
@@ -437,7 +437,7 @@ Partial Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPersonalNext.Click
+    Private Sub btnPersonalNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPersonalNext.Click
         checkTextStatus(txtFirstName, 0)
         checkTextStatus(txtLastName, 0)
         checkTextStatus(txtSSN1, 2)
@@ -482,7 +482,7 @@ Partial Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncomeNext.Click
+    Private Sub btnIncomeNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncomeNext.Click
         ' Any non-empty text passes, so non-numeric amounts are accepted here.
         checkTextStatus(txtIncome, 0)
         checkTextStatus(txtUtilities, 0)

@@ -165,12 +165,6 @@ Partial Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtLastFourSSNSearch.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
-            e.Handled = True
-        End If
-    End Sub
-
     ''' <summary>
     ''' This also fires when Text is set from code, so the record fill below moves focus between the
     ''' SSN boxes.
