@@ -80,8 +80,8 @@ Partial Public Class FrmOutReachProgram
 
             ' These two connections exist only for the deletes and are closed right after, whether
             ' or not a delete ran.
-            aConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
-            bConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+            personalConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+            financialConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
             'Deletes information that is gathered from a lookup function for editing.
             If lookupFlag = 1 Then
@@ -89,12 +89,12 @@ Partial Public Class FrmOutReachProgram
                 ' fields, so the old rows are found even if the last name or SSN was changed while
                 ' editing. Only personal_information and financial_information are cleared here;
                 ' services_requested and the per-service tables get new rows on every submit.
-                aRecSet.Open("delete from personal_information where last_name='" & EscapeSql(txtLastNameSearch.Text) & "' and SSN_last_four='" & EscapeSql(txtLastFourSSNSearch.Text) & "'", aConnection)
-                bRecSet.Open("delete from financial_information where last_name='" & EscapeSql(txtLastNameSearch.Text) & "' and SSN_last_four='" & EscapeSql(txtLastFourSSNSearch.Text) & "'", bConnection)
+                personalRecSet.Open("delete from personal_information where last_name='" & EscapeSql(txtLastNameSearch.Text) & "' and SSN_last_four='" & EscapeSql(txtLastFourSSNSearch.Text) & "'", personalConnection)
+                financialRecSet.Open("delete from financial_information where last_name='" & EscapeSql(txtLastNameSearch.Text) & "' and SSN_last_four='" & EscapeSql(txtLastFourSSNSearch.Text) & "'", financialConnection)
             End If
 
-            aConnection.Close()
-            bConnection.Close()
+            personalConnection.Close()
+            financialConnection.Close()
 
             ' Clearing the flag means a later submit in this session will not delete anything
             ' unless a new lookup sets it again.
@@ -105,7 +105,7 @@ Partial Public Class FrmOutReachProgram
             prgOutReachProgram.PerformStep()
             intProgressCheck += 1
 
-            aConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+            personalConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
             'add to personal_information table
             Sql = "insert into personal_information (first_name, last_name, MI, SSN, SSN_first_three, SSN_second_two, SSN_last_four, address, city, state, zip, email, phone_first_three, phone_second_three, phone_last_four, phone, education, marital_status, ethnicity, housing_status, branch_of_service, sex, birth_month, birth_day, birth_year, date_of_birth, REST, supportive_housing, DD_214, signature, [0-4_dep], [5-18_dep], [18-25_dep], [25-65_dep], [65-80_dep], [80+_dep], total_dependents, date) values ("
@@ -181,19 +181,19 @@ Partial Public Class FrmOutReachProgram
             ' intTotalDependants is set outside this handler; it is written as is, not recomputed
             ' from the six counts above.
             Sql = Sql & "'" & intTotalDependants & "',"
-            ' date1 is the same field written to every table in this submit, so all rows from one
-            ' save share one date value.
-            Sql = Sql & "'" & date1 & "')"
-            aConnection.Execute(Sql)
+            ' dateCurrent is the same field written to every table in this submit, so all rows from
+            ' one save share one date value.
+            Sql = Sql & "'" & dateCurrent & "')"
+            personalConnection.Execute(Sql)
 
-            aConnection.Close()
+            personalConnection.Close()
 
             prgOutReachProgram.PerformStep()
             intProgressCheck += 1
 
-            'add to financial_information table (bConnection)
+            'add to financial_information table (financialConnection)
 
-            bConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+            financialConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
             ' Financial rows carry only last name and SSN_last_four as their key, the same pair
             ' the delete above matches on.
@@ -262,18 +262,18 @@ Partial Public Class FrmOutReachProgram
             Else : Sql = Sql & "'')"
             End If
 
-            bConnection.Execute(Sql)
-            bConnection.Close()
+            financialConnection.Execute(Sql)
+            financialConnection.Close()
 
-            ' add to services_requested table (cConnection)
+            ' add to services_requested table (servicesConnection)
 
-            cConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+            servicesConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
             ' Here date is the third column, unlike personal_information, where it is the last.
             Sql = "insert into services_requested (last_name, SSN_last_four, date, clothing, food, hygiene_items, household_items, furniture, other, housing_assistance, employment_assistance) values ("
             Sql = Sql & "'" & EscapeSql(txtLastName.Text) & "',"
             Sql = Sql & "'" & EscapeSql(txtSSN3.Text) & "',"
-            Sql = Sql & "'" & date1 & "',"
+            Sql = Sql & "'" & dateCurrent & "',"
 
             If (chkClothing.Checked = True) Then
                 Sql = Sql & "'Clothing',"
@@ -317,21 +317,21 @@ Partial Public Class FrmOutReachProgram
             Else : Sql = Sql & "'')"
             End If
 
-            cConnection.Execute(Sql)
-            cConnection.Close()
+            servicesConnection.Execute(Sql)
+            servicesConnection.Close()
 
-            ' add to housing_assistance table (dConnection)
+            ' add to housing_assistance table (housingConnection)
             If (chkHousingAssistance.Checked = True) Then
 
                 ' Every table has its own connection, opened and closed around one statement, and
                 ' each Open repeats the full connection string. A change of server or catalog must
                 ' be made at every Open.
-                dConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+                housingConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
                 Sql = "insert into housing_assistance (last_name, SSN_last_four, date, transitional_housing, permanent_housing, active_duty, discharge_status, eviction_homeless) values ("
                 Sql = Sql & "'" & EscapeSql(txtLastName.Text) & "',"
                 Sql = Sql & "'" & EscapeSql(txtSSN3.Text) & "',"
-                Sql = Sql & "'" & date1 & "',"
+                Sql = Sql & "'" & dateCurrent & "',"
 
                 If (FrmHousingAssistance.chkTransitional.Checked = True) Then
                     Sql = Sql & "'Yes',"
@@ -358,55 +358,55 @@ Partial Public Class FrmOutReachProgram
                 Else : Sql = Sql & "'No')"
                 End If
 
-                dConnection.Execute(Sql)
-                dConnection.Close()
+                housingConnection.Execute(Sql)
+                housingConnection.Close()
             End If
 
-            ' add to food table (eConnection)
+            ' add to food table (foodConnection)
             If (chkFood.Checked = True) Then
 
-                eConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+                foodConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
                 Sql = "insert into food (last_name, SSN_last_four, date, food) values ("
                 Sql = Sql & "'" & EscapeSql(txtLastName.Text) & "',"
                 Sql = Sql & "'" & EscapeSql(txtSSN3.Text) & "',"
-                Sql = Sql & "'" & date1 & "',"
+                Sql = Sql & "'" & dateCurrent & "',"
                 ' This row is written only when chkFood is checked, so the food column is always
                 ' 'Yes'.
                 Sql = Sql & "'Yes')"
 
-                eConnection.Execute(Sql)
-                eConnection.Close()
+                foodConnection.Execute(Sql)
+                foodConnection.Close()
 
             End If
 
-            ' add to furniture table (fConnection)
+            ' add to furniture table (furnitureConnection)
 
             If (chkFurniture.Checked = True) Then
 
-                fConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+                furnitureConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
                 Sql = "insert into furniture (last_name, SSN_last_four, date, furniture) values ("
                 Sql = Sql & "'" & EscapeSql(txtLastName.Text) & "',"
                 Sql = Sql & "'" & EscapeSql(txtSSN3.Text) & "',"
-                Sql = Sql & "'" & date1 & "',"
+                Sql = Sql & "'" & dateCurrent & "',"
                 Sql = Sql & "'Yes')"
 
-                fConnection.Execute(Sql)
-                fConnection.Close()
+                furnitureConnection.Execute(Sql)
+                furnitureConnection.Close()
 
             End If
 
-            ' add to hygiene items table (gConnection)
+            ' add to hygiene items table (hygieneConnection)
 
             If (chkHygieneItems.Checked = True) Then
 
-                gConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+                hygieneConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
                 Sql = "insert into hygiene_items (last_name, SSN_last_four, date, male, female, boys, girls) values ("
                 Sql = Sql & "'" & EscapeSql(txtLastName.Text) & "',"
                 Sql = Sql & "'" & EscapeSql(txtSSN3.Text) & "',"
-                Sql = Sql & "'" & date1 & "',"
+                Sql = Sql & "'" & dateCurrent & "',"
 
                 If (FrmHygieneItems.chkMale.Checked = True) Then
                     Sql = Sql & "'Yes',"
@@ -423,35 +423,35 @@ Partial Public Class FrmOutReachProgram
                 Sql = Sql & "'" & FrmHygieneItems.nmcBoys.Value & "',"
                 Sql = Sql & "'" & FrmHygieneItems.nmcGirls.Value & "')"
 
-                gConnection.Execute(Sql)
-                gConnection.Close()
+                hygieneConnection.Execute(Sql)
+                hygieneConnection.Close()
 
             End If
 
-            ' add to other table (hConnection)
+            ' add to other table (otherConnection)
 
             If (chkOther.Checked = True) Then
-                hConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+                otherConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
                 Sql = "insert into other (last_name, SSN_last_four, date, other) values ("
                 Sql = Sql & "'" & EscapeSql(txtLastName.Text) & "',"
                 Sql = Sql & "'" & EscapeSql(txtSSN3.Text) & "',"
-                Sql = Sql & "'" & date1 & "',"
+                Sql = Sql & "'" & dateCurrent & "',"
                 ' The free text is quoted and escaped like every other typed value.
                 Sql = Sql & "'" & EscapeSql(txtOther.Text) & "')"
 
-                hConnection.Execute(Sql)
-                hConnection.Close()
+                otherConnection.Execute(Sql)
+                otherConnection.Close()
             End If
 
-            ' add to household_items table (iConnection)
+            ' add to household_items table (householdConnection)
             If (chkHouseholdItems.Checked = True) Then
-                iConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+                householdConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
                 Sql = "insert into household_items (last_name, SSN_last_four, date, toaster, dishes, can_opener, silverware, pots_and_pans, bed_sheets) values ("
                 Sql = Sql & "'" & EscapeSql(txtLastName.Text) & "',"
                 Sql = Sql & "'" & EscapeSql(txtSSN3.Text) & "',"
-                Sql = Sql & "'" & date1 & "',"
+                Sql = Sql & "'" & dateCurrent & "',"
 
                 If (FrmHouseholdItems.chkToaster.Checked = True) Then
                     Sql = Sql & "'Yes',"
@@ -478,18 +478,18 @@ Partial Public Class FrmOutReachProgram
                 ' typed.
                 Sql = Sql & "'" & EscapeSql(FrmHouseholdItems.cboSheets.Text) & "')"
 
-                iConnection.Execute(Sql)
-                iConnection.Close()
+                householdConnection.Execute(Sql)
+                householdConnection.Close()
             End If
 
-            ' add to employment_assistance table (jConnection)
+            ' add to employment_assistance table (employmentConnection)
             If (chkEmploymentAssistance.Checked = True) Then
-                jConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+                employmentConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
                 Sql = "insert into employment_assistance (last_name, SSN_last_four, date, work_type, job_leads, computer_training, resume, occupational_skills_assessment, interview_training, post_employment_counseling, has_resume, has_criminal_history) values ("
                 Sql = Sql & "'" & EscapeSql(txtLastName.Text) & "',"
                 Sql = Sql & "'" & EscapeSql(txtSSN3.Text) & "',"
-                Sql = Sql & "'" & date1 & "',"
+                Sql = Sql & "'" & dateCurrent & "',"
 
                 If (FrmEmploymentAssistance.rbtnFullTime.Checked = True) Then
                     Sql = Sql & "'Full Time',"
@@ -544,18 +544,18 @@ Partial Public Class FrmOutReachProgram
                 Else : Sql = Sql & "'')"
                 End If
 
-                jConnection.Execute(Sql)
-                jConnection.Close()
+                employmentConnection.Execute(Sql)
+                employmentConnection.Close()
             End If
 
-            ' add to clothing_items table (kConnection)
+            ' add to clothing_items table (clothingConnection)
             If (chkClothing.Checked = True) Then
-                kConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+                clothingConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
 
                 Sql = "insert into clothing_items (last_name, SSN_last_four, date, winter_hat_type, winter_hat_size, gloves_type, gloves_size, scarf_type, scarf_size, coat_type, coat_size, male_pants_type, male_pants_size, female_pants_type, female_pants_size, long_johns, long_johns_size, shirt_type, shirt_size, shoes_type, shoes_size, summer_hat_type, summer_hat_size, shorts_type, shorts_size, socks_type, socks_size, belt_type, belt_size, dresses, dress_size) values ("
                 Sql = Sql & "'" & EscapeSql(txtLastName.Text) & "',"
                 Sql = Sql & "'" & EscapeSql(txtSSN3.Text) & "',"
-                Sql = Sql & "'" & date1 & "',"
+                Sql = Sql & "'" & dateCurrent & "',"
 
                 Sql = Sql & "'" & EscapeSql(FrmClothingItems.cboHatWinter.Text) & "',"
                 Sql = Sql & "'" & EscapeSql(FrmClothingItems.cboHatWinterSize.Text) & "',"
@@ -598,8 +598,8 @@ Partial Public Class FrmOutReachProgram
 
                 Sql = Sql & "'" & EscapeSql(FrmClothingItems.cboDressesSize.Text) & "')"
 
-                kConnection.Execute(Sql)
-                kConnection.Close()
+                clothingConnection.Execute(Sql)
+                clothingConnection.Close()
             End If
 
             ' The name is only displayed here, so it is not escaped.

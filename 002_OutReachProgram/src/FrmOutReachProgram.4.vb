@@ -351,22 +351,22 @@ Partial Public Class FrmOutReachProgram
         End If
 
         Try
-            ' The two connections are used in turn: aConnection for the personal query and bConnection
-            ' for the financial query. Each is closed after its recordset.
-            aConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
-            bConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+            ' The two connections are used in turn: personalConnection for the personal query and
+            ' financialConnection for the financial query. Each is closed after its recordset.
+            personalConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
+            financialConnection.Open("Provider=sqloledb;Data Source=dbserver.example;Initial Catalog=OutReach;Trusted_Connection=yes;")
             Dim cmdPersonal As New ADODB.Command
-            cmdPersonal.ActiveConnection = aConnection
+            cmdPersonal.ActiveConnection = personalConnection
             ' The values are bound to the positional ? markers in the order they are appended: last
             ' name, then the last four SSN digits.
             cmdPersonal.CommandText = "select * from personal_information where last_name=? and SSN_last_four=?"
             cmdPersonal.Parameters.Append(cmdPersonal.CreateParameter("last_name", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastNameSearch.Text))
             cmdPersonal.Parameters.Append(cmdPersonal.CreateParameter("SSN_last_four", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastFourSSNSearch.Text))
-            aRecSet.Open(cmdPersonal, , CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockUnspecified)
+            personalRecSet.Open(cmdPersonal, , CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockUnspecified)
 
             ' With no match, the whole application restarts and everything entered on any open form is
             ' lost. Exit Sub keeps the fill below from running.
-            If aRecSet.EOF Then
+            If personalRecSet.EOF Then
                 MsgBox("There is no record that matches that input")
                 Application.Restart()
                 Exit Sub
@@ -375,130 +375,130 @@ Partial Public Class FrmOutReachProgram
             ' Only the first matching row is read when several clients share a last name and last four
             ' digits. Each column is assigned as is, so a Null in any of them raises an error at that
             ' line.
-            txtFirstName.Text = aRecSet.Fields("first_name").Value
-            txtLastName.Text = aRecSet.Fields("last_name").Value
-            txtMiddle.Text = aRecSet.Fields("MI").Value
-            txtSSN1.Text = aRecSet.Fields("SSN_first_three").Value
-            txtSSN2.Text = aRecSet.Fields("SSN_second_two").Value
-            txtSSN3.Text = aRecSet.Fields("SSN_last_four").Value
-            txtAddress.Text = aRecSet.Fields("address").Value
-            txtCity.Text = aRecSet.Fields("city").Value
-            txtState.Text = aRecSet.Fields("state").Value
-            txtZipCode.Text = aRecSet.Fields("zip").Value
-            txtEmailAddress.Text = aRecSet.Fields("email").Value
-            txtPhoneNumberFirstDigits.Text = aRecSet.Fields("phone_first_three").Value
-            txtPhoneNumberSecondDigits.Text = aRecSet.Fields("phone_second_three").Value
-            txtPhoneNumberThirdDigits.Text = aRecSet.Fields("phone_last_four").Value
-            cboEducation.Text = aRecSet.Fields("education").Value
-            cboMaritalStatus.Text = aRecSet.Fields("marital_status").Value
-            cboEthnicity.Text = aRecSet.Fields("ethnicity").Value
-            cboHousingStatus.Text = aRecSet.Fields("housing_status").Value
-            cboBranchOfService.Text = aRecSet.Fields("branch_of_service").Value
+            txtFirstName.Text = personalRecSet.Fields("first_name").Value
+            txtLastName.Text = personalRecSet.Fields("last_name").Value
+            txtMiddle.Text = personalRecSet.Fields("MI").Value
+            txtSSN1.Text = personalRecSet.Fields("SSN_first_three").Value
+            txtSSN2.Text = personalRecSet.Fields("SSN_second_two").Value
+            txtSSN3.Text = personalRecSet.Fields("SSN_last_four").Value
+            txtAddress.Text = personalRecSet.Fields("address").Value
+            txtCity.Text = personalRecSet.Fields("city").Value
+            txtState.Text = personalRecSet.Fields("state").Value
+            txtZipCode.Text = personalRecSet.Fields("zip").Value
+            txtEmailAddress.Text = personalRecSet.Fields("email").Value
+            txtPhoneNumberFirstDigits.Text = personalRecSet.Fields("phone_first_three").Value
+            txtPhoneNumberSecondDigits.Text = personalRecSet.Fields("phone_second_three").Value
+            txtPhoneNumberThirdDigits.Text = personalRecSet.Fields("phone_last_four").Value
+            cboEducation.Text = personalRecSet.Fields("education").Value
+            cboMaritalStatus.Text = personalRecSet.Fields("marital_status").Value
+            cboEthnicity.Text = personalRecSet.Fields("ethnicity").Value
+            cboHousingStatus.Text = personalRecSet.Fields("housing_status").Value
+            cboBranchOfService.Text = personalRecSet.Fields("branch_of_service").Value
 
             ' Only the exact strings "Male" and "Female" set a button. Any other value leaves the
             ' previous selection.
-            If aRecSet.Fields("sex").Value = "Male" Then
+            If personalRecSet.Fields("sex").Value = "Male" Then
                 rbtnMale.Checked = True
             End If
 
-            If aRecSet.Fields("sex").Value = "Female" Then
+            If personalRecSet.Fields("sex").Value = "Female" Then
                 rbtnFemale.Checked = True
             End If
 
-            txtBirthMonth.Text = aRecSet.Fields("birth_month").Value
-            txtBirthDay.Text = aRecSet.Fields("birth_day").Value
-            txtBirthYear.Text = aRecSet.Fields("birth_year").Value
+            txtBirthMonth.Text = personalRecSet.Fields("birth_month").Value
+            txtBirthDay.Text = personalRecSet.Fields("birth_day").Value
+            txtBirthYear.Text = personalRecSet.Fields("birth_year").Value
 
 
             ' Flags are stored as their label text, and a box is checked only on an exact match. A
             ' non-matching value leaves the box as it was.
-            If aRecSet.Fields("REST").Value = "REST" Then
+            If personalRecSet.Fields("REST").Value = "REST" Then
                 chkREST.Checked = True
             End If
 
-            If aRecSet.Fields("supportive_housing").Value = "Supportive Housing" Then
+            If personalRecSet.Fields("supportive_housing").Value = "Supportive Housing" Then
                 chkSupportiveHousing.Checked = True
             End If
 
             ' Setting each spinner fires its ValueChanged handler, which moves intTotalDependants by
             ' the change. The label is then overwritten with the stored total, while
             ' intTotalDependants keeps what the handlers left.
-            nmcZeroToFour.Value = aRecSet.Fields("0-4_dep").Value
-            nmcFiveToEighteen.Value = aRecSet.Fields("5-18_dep").Value
-            nmcEighteenToTwentyFive.Value = aRecSet.Fields("18-25_dep").Value
-            nmcTwentyFiveToSixtyFive.Value = aRecSet.Fields("25-65_dep").Value
-            nmcSixtyFiveToEighty.Value = aRecSet.Fields("65-80_dep").Value
-            nmcEightyPlus.Value = aRecSet.Fields("80+_dep").Value
-            lblTotalDependents.Text = aRecSet.Fields("total_dependents").Value
-            lblLastSubmission.Text = "Date of Last Visit: " & aRecSet.Fields("date").Value
+            nmcZeroToFour.Value = personalRecSet.Fields("0-4_dep").Value
+            nmcFiveToEighteen.Value = personalRecSet.Fields("5-18_dep").Value
+            nmcEighteenToTwentyFive.Value = personalRecSet.Fields("18-25_dep").Value
+            nmcTwentyFiveToSixtyFive.Value = personalRecSet.Fields("25-65_dep").Value
+            nmcSixtyFiveToEighty.Value = personalRecSet.Fields("65-80_dep").Value
+            nmcEightyPlus.Value = personalRecSet.Fields("80+_dep").Value
+            lblTotalDependents.Text = personalRecSet.Fields("total_dependents").Value
+            lblLastSubmission.Text = "Date of Last Visit: " & personalRecSet.Fields("date").Value
 
             grpClientOptions.Visible = False
             grpPersonalInfo.Visible = True
             lookupFlag = 1
             ' The date column must convert with CDate. The same value is shown as text in the
             ' last-visit label above.
-            date2 = CDate(aRecSet.Fields("date").Value)
-            daysSince = DateDiff("d", date2, date1)
-            aRecSet.Close()
-            aConnection.Close()
+            dateLastVisit = CDate(personalRecSet.Fields("date").Value)
+            daysSince = DateDiff("d", dateLastVisit, dateCurrent)
+            personalRecSet.Close()
+            personalConnection.Close()
 
             Dim cmdFinancial As New ADODB.Command
-            cmdFinancial.ActiveConnection = bConnection
+            cmdFinancial.ActiveConnection = financialConnection
             cmdFinancial.CommandText = "select * from financial_information where last_name=? and SSN_last_four=?"
             cmdFinancial.Parameters.Append(cmdFinancial.CreateParameter("last_name", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastNameSearch.Text))
             cmdFinancial.Parameters.Append(cmdFinancial.CreateParameter("SSN_last_four", DataTypeEnum.adVarChar, ParameterDirectionEnum.adParamInput, 255, txtLastFourSSNSearch.Text))
             ' A client with no financial row for the same name and digits keeps the income page
             ' empty.
-            bRecSet.Open(cmdFinancial, , CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockUnspecified)
-            If Not bRecSet.EOF Then
-                txtIncome.Text = bRecSet.Fields("gross_monthly_income").Value
-                txtUtilities.Text = bRecSet.Fields("utilities").Value
-                txtFood.Text = bRecSet.Fields("food").Value
-                txtResedentialPayment.Text = bRecSet.Fields("rent_mortgage").Value
-                txtAutomotivePayment.Text = bRecSet.Fields("automotive_payment").Value
-                txtInsurancePayment.Text = bRecSet.Fields("insurance_payment").Value
-                txtMiscExpenses.Text = bRecSet.Fields("misc_expenses").Value
+            financialRecSet.Open(cmdFinancial, , CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockUnspecified)
+            If Not financialRecSet.EOF Then
+                txtIncome.Text = financialRecSet.Fields("gross_monthly_income").Value
+                txtUtilities.Text = financialRecSet.Fields("utilities").Value
+                txtFood.Text = financialRecSet.Fields("food").Value
+                txtResedentialPayment.Text = financialRecSet.Fields("rent_mortgage").Value
+                txtAutomotivePayment.Text = financialRecSet.Fields("automotive_payment").Value
+                txtInsurancePayment.Text = financialRecSet.Fields("insurance_payment").Value
+                txtMiscExpenses.Text = financialRecSet.Fields("misc_expenses").Value
 
-                If bRecSet.Fields("SSI").Value = "SSI" Then
+                If financialRecSet.Fields("SSI").Value = "SSI" Then
                     chkIncomeSSI.Checked = True
                 End If
 
-                If bRecSet.Fields("SSDI").Value = "SSDI" Then
+                If financialRecSet.Fields("SSDI").Value = "SSDI" Then
                     chkIncomeSSDI.Checked = True
                 End If
-                If bRecSet.Fields("public_assistance").Value = "Public Assistance" Then
+                If financialRecSet.Fields("public_assistance").Value = "Public Assistance" Then
                     chkIncomePublicAssistance.Checked = True
                 End If
-                If bRecSet.Fields("other").Value = "Other" Then
+                If financialRecSet.Fields("other").Value = "Other" Then
                     chkIncomeOther.Checked = True
                 End If
-                If bRecSet.Fields("food_stamps").Value = "Food Stamps" Then
+                If financialRecSet.Fields("food_stamps").Value = "Food Stamps" Then
                     chkIncomeFoodStamps.Checked = True
                 End If
-                If bRecSet.Fields("veterans_benefits").Value = "Veterans Benefits" Then
+                If financialRecSet.Fields("veterans_benefits").Value = "Veterans Benefits" Then
                     chkIncomeVeteransBenefits.Checked = True
                 End If
-                If bRecSet.Fields("unemployment").Value = "Unemployment" Then
+                If financialRecSet.Fields("unemployment").Value = "Unemployment" Then
                     chkIncomeUnemployment.Checked = True
                 End If
-                If bRecSet.Fields("medicare_medicaid").Value = "Medicare/Medicaid" Then
+                If financialRecSet.Fields("medicare_medicaid").Value = "Medicare/Medicaid" Then
                     chkIncomeMedicare.Checked = True
                 End If
-                If bRecSet.Fields("employment").Value = "Employment" Then
+                If financialRecSet.Fields("employment").Value = "Employment" Then
                     chkIncomeEmployment.Checked = True
                 End If
-                If bRecSet.Fields("TANF").Value = "TANF" Then
+                If financialRecSet.Fields("TANF").Value = "TANF" Then
                     chkIncomeTANF.Checked = True
                 End If
             End If
 
-            bRecSet.Close()
-            bConnection.Close()
+            financialRecSet.Close()
+            financialConnection.Close()
         Finally
             ' An error while filling, such as a Null column, must not leave a connection open for
             ' the next lookup to open again.
-            If aConnection.State = ObjectStateEnum.adStateOpen Then aConnection.Close()
-            If bConnection.State = ObjectStateEnum.adStateOpen Then bConnection.Close()
+            If personalConnection.State = ObjectStateEnum.adStateOpen Then personalConnection.Close()
+            If financialConnection.State = ObjectStateEnum.adStateOpen Then financialConnection.Close()
         End Try
 
         If daysSince < 30 Then

@@ -16,28 +16,28 @@ Partial Public Class FrmOutReachProgram
     ''' form instance. Declaring them does not open any connection, and each pair belongs to this
     ''' form instance alone.
     ''' </summary>
-    Dim aConnection As New ADODB.Connection
-    Dim aRecSet As New ADODB.Recordset
-    Dim bConnection As New ADODB.Connection
-    Dim bRecSet As New ADODB.Recordset
-    Dim cConnection As New ADODB.Connection
-    Dim cRecSet As New ADODB.Recordset
-    Dim dConnection As New ADODB.Connection
-    Dim dRecSet As New ADODB.Recordset
-    Dim eConnection As New ADODB.Connection
-    Dim eRecSet As New ADODB.Recordset
-    Dim fConnection As New ADODB.Connection
-    Dim fRecSet As New ADODB.Recordset
-    Dim gConnection As New ADODB.Connection
-    Dim gRecSet As New ADODB.Recordset
-    Dim hConnection As New ADODB.Connection
-    Dim hRecSet As New ADODB.Recordset
-    Dim iConnection As New ADODB.Connection
-    Dim iRecSet As New ADODB.Recordset
-    Dim jConnection As New ADODB.Connection
-    Dim jRecSet As New ADODB.Recordset
-    Dim kConnection As New ADODB.Connection
-    Dim kRecSet As New ADODB.Recordset
+    Dim personalConnection As New ADODB.Connection
+    Dim personalRecSet As New ADODB.Recordset
+    Dim financialConnection As New ADODB.Connection
+    Dim financialRecSet As New ADODB.Recordset
+    Dim servicesConnection As New ADODB.Connection
+    Dim servicesRecSet As New ADODB.Recordset
+    Dim housingConnection As New ADODB.Connection
+    Dim housingRecSet As New ADODB.Recordset
+    Dim foodConnection As New ADODB.Connection
+    Dim foodRecSet As New ADODB.Recordset
+    Dim furnitureConnection As New ADODB.Connection
+    Dim furnitureRecSet As New ADODB.Recordset
+    Dim hygieneConnection As New ADODB.Connection
+    Dim hygieneRecSet As New ADODB.Recordset
+    Dim otherConnection As New ADODB.Connection
+    Dim otherRecSet As New ADODB.Recordset
+    Dim householdConnection As New ADODB.Connection
+    Dim householdRecSet As New ADODB.Recordset
+    Dim employmentConnection As New ADODB.Connection
+    Dim employmentRecSet As New ADODB.Recordset
+    Dim clothingConnection As New ADODB.Connection
+    Dim clothingRecSet As New ADODB.Recordset
 
     Dim intProgressCheck As Integer = 0
 
@@ -54,21 +54,22 @@ Partial Public Class FrmOutReachProgram
     Dim intEightyPlus As Integer = 0
 
     ''' <summary>
-    ''' Field initializers run once per form instance, in declaration order, so date1 is the moment
-    ''' the form was created, not the moment it is read. A form left open past midnight keeps the
-    ''' earlier date.
+    ''' Field initializers run once per form instance, in declaration order, so dateCurrent is the
+    ''' moment the form was created, not the moment it is read. A form left open past midnight keeps
+    ''' the earlier date.
     ''' </summary>
-    Dim date1 As DateTime = DateTime.Now
-    Dim date2 As DateTime
+    Dim dateCurrent As DateTime = DateTime.Now
+    Dim dateLastVisit As DateTime
     ''' <summary>
     ''' The "MM" format pads the month to two digits, so March yields "03", not "3". Any string
-    ''' comparison against monthCurrent must use the padded form. Like date1, the value is fixed
-    ''' when the form is constructed.
+    ''' comparison against monthCurrent must use the padded form. Like dateCurrent, the value is
+    ''' fixed when the form is constructed.
     ''' </summary>
-    Dim monthCurrent As String = date1.ToString("MM")
+    Dim monthCurrent As String = dateCurrent.ToString("MM")
     ''' <summary>
-    ''' daysSince is the number of days from date2, the stored date of the client's last visit, to
-    ''' date1. The returning-client lookup computes it once it has read date2.
+    ''' daysSince is the number of days from dateLastVisit, the stored date of the client's last
+    ''' visit, to dateCurrent. The returning-client lookup computes it once it has read
+    ''' dateLastVisit.
     ''' </summary>
     Dim daysSince As Integer
 
