@@ -8,7 +8,7 @@ Public Class FrmHouseholdItems
         FrmOutReachProgram.boolSilverware = chkSilverware.Checked
 
         ' The spinner keeps its default 0–100 whole-number range.
-        FrmOutReachProgram.intPotsAndPans = Convert.ToInt32(nmcPotsAndPans.Value)
+        FrmOutReachProgram.intPotsAndPans = nmcPotsAndPans.Value
 
         ' The combo box is still editable, so this may hold typed text, or be empty when no size
         ' is picked.

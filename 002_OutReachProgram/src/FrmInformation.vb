@@ -27,7 +27,6 @@ Public Class FrmInformation
     ''' box gives "Toaster: Yes".
     ''' </summary>
     Public Function outputchk(ByRef chk, ByRef str)
-        Dim ret As String
         Dim t As String
 
         If (chk.Checked = True) Then
@@ -36,9 +35,7 @@ Public Class FrmInformation
             t = "No"
         End If
 
-        ret = str & ": " & t
-
-        Return ret
+        Return str & ": " & t
     End Function
 
     ''' <summary>

@@ -193,7 +193,7 @@ Partial Public Class FrmOutReachProgram
     ''' no item still counts as empty. The label turns red, not the combo itself.
     ''' </summary>
     Public Sub checkBoxStatus(ByVal boxChecked As Object, ByVal lblChecked As Object)
-        If Convert.ToInt32(boxChecked.SelectedIndex) = -1 Then
+        If boxChecked.SelectedIndex = -1 Then
             lblChecked.BackColor = Color.Red
         Else
             lblChecked.BackColor = Color.Transparent
@@ -224,7 +224,7 @@ Partial Public Class FrmOutReachProgram
     ''' This is the reverse of checkBoxStatus: the label is shown only when an item is selected.
     ''' </summary>
     Public Sub checkBoxValue(ByVal boxChecked As Object, ByVal label As Object)
-        If Convert.ToInt32(boxChecked.SelectedIndex) = -1 Then
+        If boxChecked.SelectedIndex = -1 Then
             label.Visible = False
         Else
             label.Visible = True

@@ -525,7 +525,7 @@ Partial Public Class FrmOutReachProgram
     Private Sub DD214_DragDrop(sender As Object, e As DragEventArgs) Handles DD214.DragDrop, Signature.DragDrop
         Dim files() As String
         Dim intCounter As Integer
-        files = e.Data.GetData("FileDrop", False)
+        files = e.Data.GetData(DataFormats.FileDrop, False)
 
         For intCounter = 0 To files.Length - 1
             sender.Items.Add(files(intCounter))

@@ -35,10 +35,7 @@ Public Class clsContactInfoManager
                             ByVal telephoneLastFour As String)
         ' Parts are joined with no separator and no length check. For example, "613", "555" and
         ' "0123" give "6135550123".
-        Dim CombinedTelephoneHash As String = telephoneArea
-        CombinedTelephoneHash = CombinedTelephoneHash & telephoneFirstThree
-        CombinedTelephoneHash = CombinedTelephoneHash & telephoneLastFour
-        objContactInfo.propertyTelephone = CombinedTelephoneHash
+        objContactInfo.propertyTelephone = telephoneArea & telephoneFirstThree & telephoneLastFour
     End Sub
 
 End Class

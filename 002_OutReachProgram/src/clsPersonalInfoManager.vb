@@ -21,9 +21,7 @@ Public Class clsPersonalInfoManager
     ''' and empty parts just shorten the result.
     ''' </summary>
     Sub addSSN(ByVal ssn1 As String, ByVal ssn2 As String, ByVal ssn3 As String)
-        Dim ssn As String
-        ssn = ssn1 & ssn2 & ssn3
-        objPersonalInfo.propertySSN = ssn
+        objPersonalInfo.propertySSN = ssn1 & ssn2 & ssn3
     End Sub
 
     Sub addEmployed(ByVal employed As Boolean)
@@ -39,9 +37,7 @@ Public Class clsPersonalInfoManager
     ''' "//".
     ''' </summary>
     Sub addBirth(ByVal birthMonth As String, ByVal birthDay As String, ByVal birthYear As String)
-        Dim birth As String
-        birth = birthMonth & "/" & birthDay & "/" & birthYear
-        objPersonalInfo.propertyBirth = birth
+        objPersonalInfo.propertyBirth = birthMonth & "/" & birthDay & "/" & birthYear
     End Sub
 
     Sub addEthnicity(ByVal ethnicity As String)
