@@ -1,8 +1,4 @@
-Imports System.Data.SqlClient
 Imports System.IO
-Imports System.Drawing
-Imports System.Drawing.Printing
-Imports OutReachProgram.OutreachDatabaseDataSet
 
 Public Class FrmInformation
     ''' <summary>

@@ -1,8 +1,4 @@
 Option Explicit On
-Imports System.Data.Odbc
-Imports System.Data.SqlClient
-Imports System.Data.OleDb
-Imports ADODB.Recordset
 
 Partial Public Class FrmOutReachProgram
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Public Class clsFinancialInfoManager
     ''' <summary>
     ''' Each manager owns one record that starts with zero amounts and every flag False. The
